@@ -1,0 +1,6 @@
+Partial Class dsAusbildung
+Partial Public Class KurseDataTable
+
+End Class
+
+End Class

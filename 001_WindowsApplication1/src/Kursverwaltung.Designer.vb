@@ -39,7 +39,7 @@ Partial Class Kursverwaltung
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.dsAusbildung = New WindowsApplication1.AusbildungDataSet()
+        Me.dsAusbildung = New WindowsApplication1.dsAusbildung()
         Me.bsKontakte = New System.Windows.Forms.BindingSource(Me.components)
         Me.taKontakte = New WindowsApplication1.AusbildungDataSetTableAdapters.KontakteTableAdapter()
         Me.bsKurse = New System.Windows.Forms.BindingSource(Me.components)
@@ -63,7 +63,7 @@ Partial Class Kursverwaltung
         Me.bsStandort = New System.Windows.Forms.BindingSource(Me.components)
         Me.taStandort = New WindowsApplication1.AusbildungDataSetTableAdapters.StandortTableAdapter()
         Me.taWerbemassnahmeN = New WindowsApplication1.AusbildungNeuDataSetTableAdapters.WerbemassnahmeTableAdapter()
-        Me.dsAusbildungN = New WindowsApplication1.AusbildungNeuDataSet()
+        Me.dsAusbildungN = New WindowsApplication1.dsAusbildung()
         Me.bsKontakteN = New System.Windows.Forms.BindingSource(Me.components)
         Me.taKontakteN = New WindowsApplication1.AusbildungNeuDataSetTableAdapters.KontakteTableAdapter()
         Me.bsKurseN = New System.Windows.Forms.BindingSource(Me.components)
@@ -536,7 +536,7 @@ Partial Class Kursverwaltung
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents Label23 As System.Windows.Forms.Label
-    Friend WithEvents dsAusbildung As WindowsApplication1.AusbildungDataSet
+    Friend WithEvents dsAusbildung As WindowsApplication1.dsAusbildung
     Friend WithEvents taWerbemassnahmeN As WindowsApplication1.AusbildungNeuDataSetTableAdapters.WerbemassnahmeTableAdapter
     Friend WithEvents bsKontakte As System.Windows.Forms.BindingSource
     Friend WithEvents taKontakte As WindowsApplication1.AusbildungDataSetTableAdapters.KontakteTableAdapter
@@ -558,7 +558,7 @@ Partial Class Kursverwaltung
     Friend WithEvents taVeranstaltungen As WindowsApplication1.AusbildungDataSetTableAdapters.VeranstaltungenTableAdapter
     Friend WithEvents bsWerbemassnahme As System.Windows.Forms.BindingSource
     Friend WithEvents taWerbemassnahme As WindowsApplication1.AusbildungDataSetTableAdapters.WerbemassnahmeTableAdapter
-    Friend WithEvents dsAusbildungN As AusbildungNeuDataSet
+    Friend WithEvents dsAusbildungN As WindowsApplication1.dsAusbildung
     Friend WithEvents bsKontakteN As System.Windows.Forms.BindingSource
     Friend WithEvents taKontakteN As WindowsApplication1.AusbildungNeuDataSetTableAdapters.KontakteTableAdapter
     Friend WithEvents bsKurseN As System.Windows.Forms.BindingSource

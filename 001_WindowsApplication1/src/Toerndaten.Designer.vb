@@ -63,33 +63,33 @@ Partial Class Toerndaten
         Me.Label23 = New System.Windows.Forms.Label()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.dsToernverwaltungN = New WindowsApplication1.ToernverwaltungNeuDataSet()
+        Me.dsToernverwaltungN = New WindowsApplication1.ToernverwaltungNeu_beDataSet()
         Me.bsAgenturN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taAgenturN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.AgenturTableAdapter()
+        Me.taAgenturN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.AgenturTableAdapter()
         Me.bsBootN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taBootN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BootTableAdapter()
+        Me.taBootN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BootTableAdapter()
         Me.bsBootKalkulationN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taBootKalkulationN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BootKalkulationTableAdapter()
+        Me.taBootKalkulationN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BootKalkulationTableAdapter()
         Me.bsCharterN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taCharterN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.CharterTableAdapter()
+        Me.taCharterN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.CharterTableAdapter()
         Me.bsCrewAdressenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taCrewAdressenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.CrewAdressenTableAdapter()
+        Me.taCrewAdressenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.CrewAdressenTableAdapter()
         Me.bsListdatenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taListdatenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ListdatenTableAdapter()
+        Me.taListdatenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ListdatenTableAdapter()
         Me.bsPostleitzahlenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taPostleitzahlenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.PostleitzahlenTableAdapter()
+        Me.taPostleitzahlenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.PostleitzahlenTableAdapter()
         Me.bsSteuerdatenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taSteuerdatenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.SteuerdatenTableAdapter()
+        Me.taSteuerdatenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.SteuerdatenTableAdapter()
         Me.bsTCN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taTCN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.TCTableAdapter()
+        Me.taTCN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.TCTableAdapter()
         Me.bsToernKalkulationN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taToernKalkulationN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ToernKalkulationTableAdapter()
-        Me.taToernnameN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ToernnameTableAdapter()
+        Me.taToernKalkulationN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ToernKalkulationTableAdapter()
+        Me.taToernnameN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ToernnameTableAdapter()
         Me.bsToernnameN = New System.Windows.Forms.BindingSource(Me.components)
         Me.bsBordkassaN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taBordkassaN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BordkassaTableAdapter()
+        Me.taBordkassaN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BordkassaTableAdapter()
         Me.bsWacheplanN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taWacheplanN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.WacheplanTableAdapter()
+        Me.taWacheplanN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.WacheplanTableAdapter()
         Me.DataGridView1 = New System.Windows.Forms.DataGridView()
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ToernDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
@@ -648,28 +648,28 @@ Partial Class Toerndaten
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents dsToernverwaltungN As WindowsApplication1.ToernverwaltungNeuDataSet
+    Friend WithEvents dsToernverwaltungN As WindowsApplication1.ToernverwaltungNeu_beDataSet
     Friend WithEvents bsAgenturN As System.Windows.Forms.BindingSource
-    Friend WithEvents taAgenturN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.AgenturTableAdapter
+    Friend WithEvents taAgenturN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.AgenturTableAdapter
     Friend WithEvents bsBootN As System.Windows.Forms.BindingSource
-    Friend WithEvents taBootN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BootTableAdapter
+    Friend WithEvents taBootN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BootTableAdapter
     Friend WithEvents bsBootKalkulationN As System.Windows.Forms.BindingSource
-    Friend WithEvents taBootKalkulationN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BootKalkulationTableAdapter
+    Friend WithEvents taBootKalkulationN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BootKalkulationTableAdapter
     Friend WithEvents bsCharterN As System.Windows.Forms.BindingSource
-    Friend WithEvents taCharterN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.CharterTableAdapter
+    Friend WithEvents taCharterN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.CharterTableAdapter
     Friend WithEvents bsCrewAdressenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taCrewAdressenN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.CrewAdressenTableAdapter
+    Friend WithEvents taCrewAdressenN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.CrewAdressenTableAdapter
     Friend WithEvents bsListdatenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taListdatenN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ListdatenTableAdapter
+    Friend WithEvents taListdatenN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ListdatenTableAdapter
     Friend WithEvents bsPostleitzahlenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taPostleitzahlenN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.PostleitzahlenTableAdapter
+    Friend WithEvents taPostleitzahlenN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.PostleitzahlenTableAdapter
     Friend WithEvents bsSteuerdatenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taSteuerdatenN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.SteuerdatenTableAdapter
+    Friend WithEvents taSteuerdatenN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.SteuerdatenTableAdapter
     Friend WithEvents bsTCN As System.Windows.Forms.BindingSource
-    Friend WithEvents taTCN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.TCTableAdapter
+    Friend WithEvents taTCN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.TCTableAdapter
     Friend WithEvents bsToernKalkulationN As System.Windows.Forms.BindingSource
-    Friend WithEvents taToernKalkulationN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ToernKalkulationTableAdapter
-    Friend WithEvents taToernnameN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ToernnameTableAdapter
+    Friend WithEvents taToernKalkulationN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ToernKalkulationTableAdapter
+    Friend WithEvents taToernnameN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ToernnameTableAdapter
     Friend WithEvents dsToernverwaltung As WindowsApplication1.ToernverwaltungDataSet
     Friend WithEvents bsAgentur As System.Windows.Forms.BindingSource
     Friend WithEvents taAgentur As WindowsApplication1.ToernverwaltungDataSetTableAdapters.AgenturTableAdapter
@@ -710,9 +710,9 @@ Partial Class Toerndaten
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents bsBordkassaN As System.Windows.Forms.BindingSource
-    Friend WithEvents taBordkassaN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BordkassaTableAdapter
+    Friend WithEvents taBordkassaN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BordkassaTableAdapter
     Friend WithEvents bsWacheplanN As System.Windows.Forms.BindingSource
-    Friend WithEvents taWacheplanN As WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.WacheplanTableAdapter
+    Friend WithEvents taWacheplanN As WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.WacheplanTableAdapter
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
     Friend WithEvents bsBordkassa As System.Windows.Forms.BindingSource

@@ -51,28 +51,28 @@ Partial Class Update
         Me.bsToernname = New System.Windows.Forms.BindingSource(Me.components)
         Me.taToernname = New WindowsApplication1.ToernverwaltungDataSetTableAdapters.ToernnameTableAdapter()
         Me.bsToernnameN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.dsToernverwaltungN = New WindowsApplication1.ToernverwaltungNeuDataSet()
+        Me.dsToernverwaltungN = New WindowsApplication1.ToernverwaltungNeu_beDataSet()
         Me.bsAgenturN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taAgenturN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.AgenturTableAdapter()
+        Me.taAgenturN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.AgenturTableAdapter()
         Me.bsBootN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taBootN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BootTableAdapter()
+        Me.taBootN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BootTableAdapter()
         Me.bsBootKalkulationN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taBootKalkulationN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.BootKalkulationTableAdapter()
+        Me.taBootKalkulationN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.BootKalkulationTableAdapter()
         Me.bsCharterN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taCharterN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.CharterTableAdapter()
+        Me.taCharterN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.CharterTableAdapter()
         Me.bsCrewAdressenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taCrewAdressenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.CrewAdressenTableAdapter()
+        Me.taCrewAdressenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.CrewAdressenTableAdapter()
         Me.bsListdatenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taListdatenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ListdatenTableAdapter()
+        Me.taListdatenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ListdatenTableAdapter()
         Me.bsPostleitzahlenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taPostleitzahlenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.PostleitzahlenTableAdapter()
+        Me.taPostleitzahlenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.PostleitzahlenTableAdapter()
         Me.bsSteuerdatenN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taSteuerdatenN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.SteuerdatenTableAdapter()
+        Me.taSteuerdatenN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.SteuerdatenTableAdapter()
         Me.bsTCN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taTCN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.TCTableAdapter()
+        Me.taTCN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.TCTableAdapter()
         Me.bsToernKalkulationN = New System.Windows.Forms.BindingSource(Me.components)
-        Me.taToernKalkulationN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ToernKalkulationTableAdapter()
-        Me.taToernnameN = New WindowsApplication1.ToernverwaltungNeuDataSetTableAdapters.ToernnameTableAdapter()
+        Me.taToernKalkulationN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ToernKalkulationTableAdapter()
+        Me.taToernnameN = New WindowsApplication1.ToernverwaltungNeu_beDataSetTableAdapters.ToernnameTableAdapter()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.dsToernverwaltung, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -417,29 +417,29 @@ Partial Class Update
     Friend WithEvents taToernKalkulation As WindowsApplication1.ToernverwaltungDataSetTableAdapters.ToernKalkulationTableAdapter
     Friend WithEvents bsToernname As System.Windows.Forms.BindingSource
     Friend WithEvents taToernname As WindowsApplication1.ToernverwaltungDataSetTableAdapters.ToernnameTableAdapter
-    Friend WithEvents dsToernverwaltungN As ToernverwaltungNeuDataSet
+    Friend WithEvents dsToernverwaltungN As ToernverwaltungNeu_beDataSet
     Friend WithEvents bsAgenturN As System.Windows.Forms.BindingSource
-    Friend WithEvents taAgenturN As ToernverwaltungNeuDataSetTableAdapters.AgenturTableAdapter
+    Friend WithEvents taAgenturN As ToernverwaltungNeu_beDataSetTableAdapters.AgenturTableAdapter
     Friend WithEvents bsBootN As System.Windows.Forms.BindingSource
-    Friend WithEvents taBootN As ToernverwaltungNeuDataSetTableAdapters.BootTableAdapter
+    Friend WithEvents taBootN As ToernverwaltungNeu_beDataSetTableAdapters.BootTableAdapter
     Friend WithEvents bsBootKalkulationN As System.Windows.Forms.BindingSource
-    Friend WithEvents taBootKalkulationN As ToernverwaltungNeuDataSetTableAdapters.BootKalkulationTableAdapter
+    Friend WithEvents taBootKalkulationN As ToernverwaltungNeu_beDataSetTableAdapters.BootKalkulationTableAdapter
     Friend WithEvents bsCharterN As System.Windows.Forms.BindingSource
-    Friend WithEvents taCharterN As ToernverwaltungNeuDataSetTableAdapters.CharterTableAdapter
+    Friend WithEvents taCharterN As ToernverwaltungNeu_beDataSetTableAdapters.CharterTableAdapter
     Friend WithEvents bsCrewAdressenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taCrewAdressenN As ToernverwaltungNeuDataSetTableAdapters.CrewAdressenTableAdapter
+    Friend WithEvents taCrewAdressenN As ToernverwaltungNeu_beDataSetTableAdapters.CrewAdressenTableAdapter
     Friend WithEvents bsListdatenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taListdatenN As ToernverwaltungNeuDataSetTableAdapters.ListdatenTableAdapter
+    Friend WithEvents taListdatenN As ToernverwaltungNeu_beDataSetTableAdapters.ListdatenTableAdapter
     Friend WithEvents bsPostleitzahlenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taPostleitzahlenN As ToernverwaltungNeuDataSetTableAdapters.PostleitzahlenTableAdapter
+    Friend WithEvents taPostleitzahlenN As ToernverwaltungNeu_beDataSetTableAdapters.PostleitzahlenTableAdapter
     Friend WithEvents bsSteuerdatenN As System.Windows.Forms.BindingSource
-    Friend WithEvents taSteuerdatenN As ToernverwaltungNeuDataSetTableAdapters.SteuerdatenTableAdapter
+    Friend WithEvents taSteuerdatenN As ToernverwaltungNeu_beDataSetTableAdapters.SteuerdatenTableAdapter
     Friend WithEvents bsTCN As System.Windows.Forms.BindingSource
-    Friend WithEvents taTCN As ToernverwaltungNeuDataSetTableAdapters.TCTableAdapter
+    Friend WithEvents taTCN As ToernverwaltungNeu_beDataSetTableAdapters.TCTableAdapter
     Friend WithEvents bsToernKalkulationN As System.Windows.Forms.BindingSource
-    Friend WithEvents taToernKalkulationN As ToernverwaltungNeuDataSetTableAdapters.ToernKalkulationTableAdapter
+    Friend WithEvents taToernKalkulationN As ToernverwaltungNeu_beDataSetTableAdapters.ToernKalkulationTableAdapter
     Friend WithEvents bsToernnameN As System.Windows.Forms.BindingSource
-    Friend WithEvents taToernnameN As ToernverwaltungNeuDataSetTableAdapters.ToernnameTableAdapter
+    Friend WithEvents taToernnameN As ToernverwaltungNeu_beDataSetTableAdapters.ToernnameTableAdapter
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
 End Class

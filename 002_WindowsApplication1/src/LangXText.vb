@@ -55,7 +55,7 @@ Public Class LangXText
 
                         End If
                     Next
-                    If beginn + 1 >= quellLaenge Then Exit For
+                    If beginn >= quellLaenge Then Exit For
                 Next
             End If
         End If

@@ -62,7 +62,7 @@ Public Class Langtext
                         ' Hier nicht notwendig, da schon die Pace beachtet wird
 
                     Next
-                    If beginn + 1 >= Textlange Then Exit For
+                    If beginn >= Textlange Then Exit For
                 Next
             End If
         End If

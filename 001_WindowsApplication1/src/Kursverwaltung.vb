@@ -825,7 +825,7 @@ Public Class Kursverwaltung
 
         ' Both names resolve against the current directory, while the backup target is under the
         ' program folder.
-        If My.Computer.FileSystem.FileExists("Ausbildung.mdb") And My.Computer.FileSystem.FileExists("Ausbildungneu.mdb") Then
+        If My.Computer.FileSystem.FileExists("Ausbildung.mdb") And My.Computer.FileSystem.FileExists("AusbildungNeu.mdb") Then
             'Zuerst Ausbildung kopieren
             fl = IsFileInUse("Ausbildung.mdb")
             ' CopyFile does not overwrite, so an existing AusbildungAlt.mdb raises an exception

@@ -1419,6 +1419,7 @@ Public Class Toerndaten
         Bordkassa()
         Wacheplan()
         Postleitzahlen()
+        Steuerdaten()
         Dim neuer As String
         Dim alteDatei As String
         Dim neuDatei As String

@@ -39,9 +39,9 @@ Public Class Update
 
         ' The folder sits beside the program file. A failed create is silently ignored, so later
         ' code cannot rely on the folder existing.
-        If Not System.IO.Directory.Exists(My.Application.Info.DirectoryPath + "\UpdateTD") Then
+        If Not System.IO.Directory.Exists(My.Application.Info.DirectoryPath + "\updateTD") Then
             Try
-                System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\UpdateTD")
+                System.IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\updateTD")
             Catch ex As Exception
 
             End Try

@@ -9,4 +9,12 @@ Public Class Menü
     ''' </summary>
     Public RestText As String = ""
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        My.Forms.Update.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Kursverwaltung.Show()
+    End Sub
+
 End Class

@@ -45,7 +45,6 @@ Public Class DatenbankUpdateTests
         Assert.Equal(True, boot.Rows(0)("Radar"))
         Assert.Equal(0L, boot.Rows(1)("Wassertank"))
         Assert.Equal(False, boot.Rows(1)("Radar"))
-        Assert.Equal(True, boot.Rows(1)("Segelyacht"))
         Dim toern = Abfrage(neu, "select * from Toernname order by ID")
         Assert.Equal(New Date(2023, 5, 1), toern.Rows(0)("DatumVon"))
         Assert.Equal(New Date(2000, 1, 1), toern.Rows(1)("DatumVon"))

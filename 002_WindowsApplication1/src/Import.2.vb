@@ -99,9 +99,9 @@ Partial Public Class Import
             DataGridView3.Rows.Add()
             DataGridView3.BeginEdit(row)
             DataGridView3.Rows(row).Cells(2).Value = dsExport.CharterE.Rows(ic)("Charterfirma").ToString
-            ' For a company, the name goes in column 2 and the status in column 5. Agencies use
+            ' For a company, the name goes in column 2 and the status in column 6. Agencies use
             ' columns 4 and 6, and crew members use columns 3 and 6.
-            DataGridView3.Rows(row).Cells(5).Value = "importiert"
+            DataGridView3.Rows(row).Cells(6).Value = "importiert"
             DataGridView3.Update()
             DataGridView3.EndEdit()
 

@@ -141,8 +141,8 @@ Partial Public Class Import
         vergleich(dsToernverwaltung.Agentur.Rows(0).Item("email"), dsExport.AgenturE.Rows(ic).Item("email").ToString, 4, "email")
         vergleich(dsToernverwaltung.Agentur.Rows(0).Item("WEB"), dsExport.AgenturE.Rows(ic).Item("WEB").ToString, 4, "WEB")
         ' The local table calls this column Ansprechspartner, while the export calls it
-        ' Ansprechsperson. The label passed follows the export name.
-        vergleich(dsToernverwaltung.Agentur.Rows(0).Item("Ansprechspartner"), dsExport.AgenturE.Rows(ic).Item("Ansprechsperson").ToString, 4, "Ansprechsperson")
+        ' Ansprechsperson. vergleich writes the local column, so the local name is passed.
+        vergleich(dsToernverwaltung.Agentur.Rows(0).Item("Ansprechspartner"), dsExport.AgenturE.Rows(ic).Item("Ansprechsperson").ToString, 4, "Ansprechspartner")
         vergleich(dsToernverwaltung.Agentur.Rows(0).Item("Bemerkung"), dsExport.AgenturE.Rows(ic).Item("Bemerkung").ToString, 4, "Bemerkung")
         vergleich(dsToernverwaltung.Agentur.Rows(0).Item("Fax"), dsExport.AgenturE.Rows(ic).Item("Fax").ToString, 4, "Fax")
         taAgentur.Update(dsToernverwaltung.Agentur)

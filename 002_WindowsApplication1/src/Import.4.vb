@@ -322,7 +322,7 @@ ende1:
                 DataGridView3.EndEdit()
             End If
         End If
-        id = DataGridView3.RowCount
+        id = DataGridView3.RowCount - 1
         If pfadLogbuch > " " Then
             neueBezeichnung = verz & "\export\logbuch\" & aaa1 & ".pdf"
 
@@ -379,7 +379,7 @@ ende1:
         Dim pfadBoot As String
         Dim pfadMarina As String
         Dim id As Integer
-        id = DataGridView3.RowCount
+        id = DataGridView3.RowCount - 1
         pfadBoot = GetSetting("Boot", "Pfad", "T", " ")
         pfadMarina = GetSetting("Marina", "Pfad", "T", " ")
         aaa1 = CStr(bez)
@@ -396,12 +396,11 @@ ende1:
 
                 DataGridView3.Rows(id).Cells(2).Value = bez
 
-                ' The target folder is the form field boot. pfadBoot only decides whether boat
-                ' photos are imported at all.
-                If My.Computer.FileSystem.FileExists(Trim(boot & aaa1 & "1.jpg")) Then
+                ' The target folder is the boat photo path setting, as for the other kinds of file.
+                If My.Computer.FileSystem.FileExists(Trim(pfadBoot & aaa1 & "1.jpg")) Then
                     DataGridView3.Rows(id).Cells(6).Value = "Boot Foto wurde nicht ersetzt"
                 Else
-                    File.Copy(neueBezeichnung, boot & aaa1 & "1.jpg", True)
+                    File.Copy(neueBezeichnung, pfadBoot & aaa1 & "1.jpg", True)
                     DataGridView3.Rows(id).Cells(6).Value = "Boot Foto wurde importiert"
                 End If
                 DataGridView3.Update()
@@ -416,10 +415,10 @@ ende1:
 
                 DataGridView3.Rows(id).Cells(0).Value = dsExport.ToernnameE.Rows(ij).Item("toernbezeichnung").ToString
 
-                If My.Computer.FileSystem.FileExists(Trim(boot & aaa1 & "2.jpg")) Then
+                If My.Computer.FileSystem.FileExists(Trim(pfadBoot & aaa1 & "2.jpg")) Then
                     DataGridView3.Rows(id).Cells(6).Value = "Boot Foto wurde nicht ersetzt"
                 Else
-                    File.Copy(neueBezeichnung, boot & aaa1 & "2.jpg", True)
+                    File.Copy(neueBezeichnung, pfadBoot & aaa1 & "2.jpg", True)
                     DataGridView3.Rows(id).Cells(6).Value = "Boot Foto wurde importiert"
 
                 End If
@@ -429,6 +428,7 @@ ende1:
         End If
         ' The marina photo is handled independently of the boat setting and is skipped when no
         ' marina path is stored.
+        id = DataGridView3.RowCount - 1
         If pfadMarina > " " Then
             aaa1 = CStr(mari)
 
@@ -487,13 +487,13 @@ ende1:
         End If
     End Sub
     ''' <summary>
-    ''' Marina photos imported here go to the folder stored for crew photos (setting "Foto"), not to
-    ''' the marina path used in BootDir.
+    ''' Marina photos imported here go to the folder stored for marina photos (setting "Marina"),
+    ''' the same marina path as in BootDir.
     ''' </summary>
     Private Sub MarinaDir(bez)
         Dim neueBezeichnung As String
         Dim pfadCrewFoto As String
-        pfadCrewFoto = GetSetting("Foto", "Pfad", "T", "")
+        pfadCrewFoto = GetSetting("Marina", "Pfad", "T", "")
         Dim id As Integer
         id = DataGridView3.RowCount - 1
         aaa1 = CStr(bez)
@@ -501,7 +501,7 @@ ende1:
         aaa1 = aaa1.Replace(" ", "")
         aaa1 = aaa1.Replace("/", "")
         If pfadCrewFoto > " " Then
-            neueBezeichnung = verz & "\export\marina\" & aaa1 & ".jpg"
+            neueBezeichnung = verz & "\export\Marina\" & aaa1 & ".jpg"
             If My.Computer.FileSystem.FileExists(neueBezeichnung) Then
 
                 DataGridView3.Rows.Add()

@@ -264,7 +264,7 @@ Partial Public Class Import
 
     ''' <summary>
     ''' Looks up the crew address by vzname, then adds or updates it. crewDir then runs for the
-    ''' current boot and boot1 is reset, whatever the match count.
+    ''' crew member and boot1 is reset, whatever the match count.
     ''' </summary>
     Private Sub Adressenimport(ByVal namevz)
 
@@ -295,7 +295,7 @@ Partial Public Class Import
 
         End Select
 
-        crewDir(boot)
+        crewDir(namevz)
         boot1 = " "
 
     End Sub

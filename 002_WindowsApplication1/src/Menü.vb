@@ -17,4 +17,8 @@ Public Class Menü
         Kursverwaltung.Show()
     End Sub
 
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Import.Show()
+    End Sub
+
 End Class

@@ -1,4 +1,5 @@
 -- Ausbildung.mdb und AusbildungNeu.mdb: Tabellen und Spalten wie in den typisierten DataSets. Eine .mdb ist hier eine SQLite-Datei.
+-- Ja/Nein-Felder sind wie bei Access nie leer: Null wird zu Nein.
 CREATE TABLE "Kursmaterial" (
   "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
   "Material" TEXT,
@@ -98,9 +99,9 @@ CREATE TABLE "Kontakte" (
   "reserve3" TEXT,
   "reserve4" TEXT,
   "reserve5" TEXT,
-  "reserve11" BIT,
-  "reserve41" BIT,
-  "reserve51" BIT
+  "reserve11" BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "reserve41" BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
+  "reserve51" BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0
 );
 CREATE TABLE "Standort" (
   "ID" INTEGER PRIMARY KEY AUTOINCREMENT,
@@ -155,7 +156,7 @@ CREATE TABLE "Termine" (
   "VZName" TEXT,
   "Datum" DATETIME,
   "Thema" TEXT,
-  "Anwesend" BIT,
+  "Anwesend" BIT NOT NULL ON CONFLICT REPLACE DEFAULT 0,
   "Bemerkung" TEXT,
   "AnzahlEinheiten" TEXT
 );

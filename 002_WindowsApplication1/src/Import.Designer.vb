@@ -164,6 +164,7 @@ Partial Class Import
         'TextBox16
         '
         Me.TextBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsToernname, "IDToern", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.TextBox16.DataBindings("Text").ControlUpdateMode = System.Windows.Forms.ControlUpdateMode.Never
         Me.TextBox16.Location = New System.Drawing.Point(938, 17)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.ReadOnly = True

@@ -137,11 +137,6 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
         End Sub
 
-        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
-            befehlsText = cmdText
-            verbindung = connection
-        End Sub
-
         Public Overrides Property CommandText As String
             Get
                 Return befehlsText

@@ -40,112 +40,12 @@ Partial Public Class CrewbesprechungDataSet
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-        MyBase.New(info, context, false)
-        If (Me.IsBinarySerialized(info, context) = true) Then
-            Me.InitVars(false)
-            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
-            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
-            Return
-        End If
-        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
-        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
-            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
-            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("Ablauf")) Is Nothing) Then
-                MyBase.Tables.Add(New AblaufDataTable(ds.Tables("Ablauf")))
-            End If
-            If (Not (ds.Tables("AnRueckReise")) Is Nothing) Then
-                MyBase.Tables.Add(New AnRueckReiseDataTable(ds.Tables("AnRueckReise")))
-            End If
-            If (Not (ds.Tables("CrewDetails")) Is Nothing) Then
-                MyBase.Tables.Add(New CrewDetailsDataTable(ds.Tables("CrewDetails")))
-            End If
-            If (Not (ds.Tables("Einkaufsliste")) Is Nothing) Then
-                MyBase.Tables.Add(New EinkaufslisteDataTable(ds.Tables("Einkaufsliste")))
-            End If
-            If (Not (ds.Tables("ErsteTag")) Is Nothing) Then
-                MyBase.Tables.Add(New ErsteTagDataTable(ds.Tables("ErsteTag")))
-            End If
-            If (Not (ds.Tables("Temp")) Is Nothing) Then
-                MyBase.Tables.Add(New TempDataTable(ds.Tables("Temp")))
-            End If
-            Me.DataSetName = ds.DataSetName
-            Me.Prefix = ds.Prefix
-            Me.Namespace = ds.Namespace
-            Me.Locale = ds.Locale
-            Me.CaseSensitive = ds.CaseSensitive
-            Me.EnforceConstraints = ds.EnforceConstraints
-            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
-            Me.InitVars
-        Else
-            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-        End If
-        Me.GetSerializationData(info, context)
-        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
-        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
-    End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Ablauf() As AblaufDataTable
-        Get
-            Return Me.tableAblauf
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property AnRueckReise() As AnRueckReiseDataTable
         Get
             Return Me.tableAnRueckReise
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property CrewDetails() As CrewDetailsDataTable
-        Get
-            Return Me.tableCrewDetails
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Einkaufsliste() As EinkaufslisteDataTable
-        Get
-            Return Me.tableEinkaufsliste
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property ErsteTag() As ErsteTagDataTable
-        Get
-            Return Me.tableErsteTag
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property Temp() As TempDataTable
-        Get
-            Return Me.tableTemp
         End Get
     End Property
     
@@ -161,92 +61,6 @@ Partial Public Class CrewbesprechungDataSet
             Me._schemaSerializationMode = value
         End Set
     End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
-        Get
-            Return MyBase.Tables
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
-        Get
-            Return MyBase.Relations
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Sub InitializeDerivedDataSet()
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
-    End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As CrewbesprechungDataSet = CType(MyBase.Clone,CrewbesprechungDataSet)
-        cln.InitVars
-        cln.SchemaSerializationMode = Me.SchemaSerializationMode
-        Return cln
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Function ShouldSerializeTables() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Function ShouldSerializeRelations() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
-        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
-            Me.Reset
-            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
-            ds.ReadXml(reader)
-            If (Not (ds.Tables("Ablauf")) Is Nothing) Then
-                MyBase.Tables.Add(New AblaufDataTable(ds.Tables("Ablauf")))
-            End If
-            If (Not (ds.Tables("AnRueckReise")) Is Nothing) Then
-                MyBase.Tables.Add(New AnRueckReiseDataTable(ds.Tables("AnRueckReise")))
-            End If
-            If (Not (ds.Tables("CrewDetails")) Is Nothing) Then
-                MyBase.Tables.Add(New CrewDetailsDataTable(ds.Tables("CrewDetails")))
-            End If
-            If (Not (ds.Tables("Einkaufsliste")) Is Nothing) Then
-                MyBase.Tables.Add(New EinkaufslisteDataTable(ds.Tables("Einkaufsliste")))
-            End If
-            If (Not (ds.Tables("ErsteTag")) Is Nothing) Then
-                MyBase.Tables.Add(New ErsteTagDataTable(ds.Tables("ErsteTag")))
-            End If
-            If (Not (ds.Tables("Temp")) Is Nothing) Then
-                MyBase.Tables.Add(New TempDataTable(ds.Tables("Temp")))
-            End If
-            Me.DataSetName = ds.DataSetName
-            Me.Prefix = ds.Prefix
-            Me.Namespace = ds.Namespace
-            Me.Locale = ds.Locale
-            Me.CaseSensitive = ds.CaseSensitive
-            Me.EnforceConstraints = ds.EnforceConstraints
-            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
-            Me.InitVars
-        Else
-            Me.ReadXml(reader)
-            Me.InitVars
-        End If
-    End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -328,97 +142,11 @@ Partial Public Class CrewbesprechungDataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeAblauf() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeAnRueckReise() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeCrewDetails() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeEinkaufsliste() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeErsteTag() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeTemp() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
         If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
             Me.InitVars
         End If
     End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-        Dim ds As CrewbesprechungDataSet = New CrewbesprechungDataSet()
-        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-        any.Namespace = ds.Namespace
-        sequence.Items.Add(any)
-        type.Particle = sequence
-        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-        If xs.Contains(dsSchema.TargetNamespace) Then
-            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-            Try 
-                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                dsSchema.Write(s1)
-                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                Do While schemas.MoveNext
-                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                    s2.SetLength(0)
-                    schema.Write(s2)
-                    If (s1.Length = s2.Length) Then
-                        s1.Position = 0
-                        s2.Position = 0
-                        
-                        Do While ((s1.Position <> s1.Length)  _
-                                    AndAlso (s1.ReadByte = s2.ReadByte))
-                            
-                            
-                        Loop
-                        If (s1.Position = s1.Length) Then
-                            Return type
-                        End If
-                    End If
-                    
-                Loop
-            Finally
-                If (Not (s1) Is Nothing) Then
-                    s1.Close
-                End If
-                If (Not (s2) Is Nothing) Then
-                    s2.Close
-                End If
-            End Try
-        End If
-        xs.Add(dsSchema)
-        Return type
-    End Function
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub AblaufRowChangeEventHandler(ByVal sender As Object, ByVal e As AblaufRowChangeEvent)
@@ -431,9 +159,6 @@ Partial Public Class CrewbesprechungDataSet
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub EinkaufslisteRowChangeEventHandler(ByVal sender As Object, ByVal e As EinkaufslisteRowChangeEvent)
-    
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Delegate Sub ErsteTagRowChangeEventHandler(ByVal sender As Object, ByVal e As ErsteTagRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Public Delegate Sub TempRowChangeEventHandler(ByVal sender As Object, ByVal e As TempRowChangeEvent)

@@ -40,56 +40,6 @@ Partial Public Class ExportDataSet
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-        MyBase.New(info, context, false)
-        If (Me.IsBinarySerialized(info, context) = true) Then
-            Me.InitVars(false)
-            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
-            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
-            Return
-        End If
-        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
-        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
-            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
-            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("BootE")) Is Nothing) Then
-                MyBase.Tables.Add(New BootEDataTable(ds.Tables("BootE")))
-            End If
-            If (Not (ds.Tables("CharterE")) Is Nothing) Then
-                MyBase.Tables.Add(New CharterEDataTable(ds.Tables("CharterE")))
-            End If
-            If (Not (ds.Tables("AgenturE")) Is Nothing) Then
-                MyBase.Tables.Add(New AgenturEDataTable(ds.Tables("AgenturE")))
-            End If
-            If (Not (ds.Tables("CrewAdressenE")) Is Nothing) Then
-                MyBase.Tables.Add(New CrewAdressenEDataTable(ds.Tables("CrewAdressenE")))
-            End If
-            If (Not (ds.Tables("TCE")) Is Nothing) Then
-                MyBase.Tables.Add(New TCEDataTable(ds.Tables("TCE")))
-            End If
-            If (Not (ds.Tables("ToernnameE")) Is Nothing) Then
-                MyBase.Tables.Add(New ToernnameEDataTable(ds.Tables("ToernnameE")))
-            End If
-            Me.DataSetName = ds.DataSetName
-            Me.Prefix = ds.Prefix
-            Me.Namespace = ds.Namespace
-            Me.Locale = ds.Locale
-            Me.CaseSensitive = ds.CaseSensitive
-            Me.EnforceConstraints = ds.EnforceConstraints
-            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
-            Me.InitVars
-        Else
-            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-        End If
-        Me.GetSerializationData(info, context)
-        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
-        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
-        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
-    End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
@@ -161,92 +111,6 @@ Partial Public Class ExportDataSet
             Me._schemaSerializationMode = value
         End Set
     End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
-        Get
-            Return MyBase.Tables
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
-    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
-        Get
-            Return MyBase.Relations
-        End Get
-    End Property
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Sub InitializeDerivedDataSet()
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
-    End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As ExportDataSet = CType(MyBase.Clone,ExportDataSet)
-        cln.InitVars
-        cln.SchemaSerializationMode = Me.SchemaSerializationMode
-        Return cln
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Function ShouldSerializeTables() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Function ShouldSerializeRelations() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
-        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
-            Me.Reset
-            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet
-            ds.ReadXml(reader)
-            If (Not (ds.Tables("BootE")) Is Nothing) Then
-                MyBase.Tables.Add(New BootEDataTable(ds.Tables("BootE")))
-            End If
-            If (Not (ds.Tables("CharterE")) Is Nothing) Then
-                MyBase.Tables.Add(New CharterEDataTable(ds.Tables("CharterE")))
-            End If
-            If (Not (ds.Tables("AgenturE")) Is Nothing) Then
-                MyBase.Tables.Add(New AgenturEDataTable(ds.Tables("AgenturE")))
-            End If
-            If (Not (ds.Tables("CrewAdressenE")) Is Nothing) Then
-                MyBase.Tables.Add(New CrewAdressenEDataTable(ds.Tables("CrewAdressenE")))
-            End If
-            If (Not (ds.Tables("TCE")) Is Nothing) Then
-                MyBase.Tables.Add(New TCEDataTable(ds.Tables("TCE")))
-            End If
-            If (Not (ds.Tables("ToernnameE")) Is Nothing) Then
-                MyBase.Tables.Add(New ToernnameEDataTable(ds.Tables("ToernnameE")))
-            End If
-            Me.DataSetName = ds.DataSetName
-            Me.Prefix = ds.Prefix
-            Me.Namespace = ds.Namespace
-            Me.Locale = ds.Locale
-            Me.CaseSensitive = ds.CaseSensitive
-            Me.EnforceConstraints = ds.EnforceConstraints
-            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
-            Me.InitVars
-        Else
-            Me.ReadXml(reader)
-            Me.InitVars
-        End If
-    End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -325,42 +189,6 @@ Partial Public Class ExportDataSet
         Me.tableToernnameE = New ToernnameEDataTable
         MyBase.Tables.Add(Me.tableToernnameE)
     End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeBootE() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeCharterE() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeAgenturE() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeCrewAdressenE() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeTCE() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeToernnameE() As Boolean
-        Return false
-    End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

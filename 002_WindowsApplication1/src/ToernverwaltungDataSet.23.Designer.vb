@@ -153,13 +153,6 @@ Partial Public Class ToernverwaltungDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnID
@@ -590,23 +583,6 @@ Partial Public Class ToernverwaltungDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As BootRow
-            Get
-                Return CType(Me.Rows(index),BootRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event BootRowChanging As BootRowChangeEventHandler
         
@@ -618,42 +594,6 @@ Partial Public Class ToernverwaltungDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event BootRowDeleted As BootRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddBootRow(ByVal row As BootRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddBootRow(ByVal Bootname As String, ByVal Marke As String, ByVal Schiffstyp As String, ByVal Kielart As String, ByVal Schiffsnummer As String, ByVal Durchfahrtshoehe As String, ByVal Länge As String, ByVal Breite As String, ByVal Verdrängung As String, ByVal Tiefgang As String, ByVal Großsegel As String, ByVal Vorsegel As String, ByVal Wassertank As Integer, ByVal Dieseltank As Integer, ByVal Starterbatterie As Integer, ByVal Servicebatterie As Integer, ByVal Kabinenanzahl As Integer, ByVal Kojenanzahl As Integer, ByVal Nassraeumeanzahl As Integer, ByVal Motor As Integer, ByVal Kaution As Decimal, ByVal Bild As String, ByVal Charterfirma As String, ByVal Bemerkung As String, ByVal test As String, ByVal Grosssegelart As String, ByVal Baujahr As Integer, ByVal Marinaort As String, ByVal Marina As String, ByVal Ansprechsperson As String, ByVal Mobile As String, ByVal Radar As Boolean, ByVal Bugstrahlruder As Boolean, ByVal Clubnachlas As Boolean, ByVal Heizung As Boolean, ByVal Klimaanlage As Boolean, ByVal MMSI As String, ByVal R1 As String, ByVal R2 As String, ByVal R3 As String, ByVal Motoryacht As Boolean, ByVal Segelyacht As Boolean, ByVal VerbrauchLiterproSm As Single, ByVal Reinigung As Decimal, ByVal Bettzeug As Decimal, ByVal Aussenborder As Decimal, ByVal Gas As Decimal, ByVal Spinaker As Decimal, ByVal Permit As Decimal, ByVal Marinakosten As Decimal, ByVal SonstigeKosten As Decimal, ByVal Inverter As Decimal, ByVal WiFi As Decimal) As BootRow
-            Dim rowBootRow As BootRow = CType(Me.NewRow,BootRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Bootname, Marke, Schiffstyp, Kielart, Schiffsnummer, Durchfahrtshoehe, Länge, Breite, Verdrängung, Tiefgang, Großsegel, Vorsegel, Wassertank, Dieseltank, Starterbatterie, Servicebatterie, Kabinenanzahl, Kojenanzahl, Nassraeumeanzahl, Motor, Kaution, Bild, Charterfirma, Bemerkung, test, Grosssegelart, Baujahr, Marinaort, Marina, Ansprechsperson, Mobile, Radar, Bugstrahlruder, Clubnachlas, Heizung, Klimaanlage, MMSI, R1, R2, R3, Motoryacht, Segelyacht, VerbrauchLiterproSm, Reinigung, Bettzeug, Aussenborder, Gas, Spinaker, Permit, Marinakosten, SonstigeKosten, Inverter, WiFi}
-            rowBootRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowBootRow)
-            Return rowBootRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByID(ByVal ID As Integer) As BootRow
-            Return CType(Me.Rows.Find(New Object() {ID}),BootRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As BootDataTable = CType(MyBase.Clone,BootDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New BootDataTable()
-        End Function
     End Class
     
     '''<summary>
@@ -674,21 +614,5 @@ Partial Public Class ToernverwaltungDataSet
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As BootRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 End Class

@@ -105,21 +105,6 @@ Partial Public Class ToernverwaltungDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property BezeichnungColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnBezeichnung
@@ -350,23 +335,6 @@ Partial Public Class ToernverwaltungDataSet
             End Get
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As SteuerdatenRow
-            Get
-                Return CType(Me.Rows(index),SteuerdatenRow)
-            End Get
-        End Property
-        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event SteuerdatenRowChanging As SteuerdatenRowChangeEventHandler
         
@@ -378,42 +346,6 @@ Partial Public Class ToernverwaltungDataSet
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event SteuerdatenRowDeleted As SteuerdatenRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Sub AddSteuerdatenRow(ByVal row As SteuerdatenRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddSteuerdatenRow(ByVal Bezeichnung As String, ByVal Feld1 As String, ByVal Feld2 As String, ByVal Feld3 As String, ByVal Feld4 As String, ByVal Feld5 As String, ByVal Feld6 As String, ByVal Feld7 As String, ByVal Feld8 As String, ByVal Feld9 As String, ByVal Feld10 As String, ByVal Feld11 As String, ByVal Feld12 As String, ByVal Feld13 As String, ByVal Feld14 As String, ByVal Feld15 As String, ByVal Feld16 As String, ByVal Feld17 As String, ByVal Feld18 As String, ByVal Feld19 As String, ByVal Feld20 As String, ByVal feld21 As String, ByVal feld22 As String, ByVal feld23 As String, ByVal feld24 As String, ByVal feld25 As String, ByVal feld26 As String, ByVal feld27 As String, ByVal feld28 As String) As SteuerdatenRow
-            Dim rowSteuerdatenRow As SteuerdatenRow = CType(Me.NewRow,SteuerdatenRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Bezeichnung, Feld1, Feld2, Feld3, Feld4, Feld5, Feld6, Feld7, Feld8, Feld9, Feld10, Feld11, Feld12, Feld13, Feld14, Feld15, Feld16, Feld17, Feld18, Feld19, Feld20, feld21, feld22, feld23, feld24, feld25, feld26, feld27, feld28}
-            rowSteuerdatenRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowSteuerdatenRow)
-            Return rowSteuerdatenRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function FindByID(ByVal ID As Integer) As SteuerdatenRow
-            Return CType(Me.Rows.Find(New Object() {ID}),SteuerdatenRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As SteuerdatenDataTable = CType(MyBase.Clone,SteuerdatenDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New SteuerdatenDataTable()
-        End Function
     End Class
     
     Partial Public Class SteuerdatenRow
@@ -425,92 +357,6 @@ Partial Public Class ToernverwaltungDataSet
             MyBase.New(rb)
             Me.tableSteuerdaten = CType(Me.Table,SteuerdatenDataTable)
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property ID() As Integer
-            Get
-                Return CType(Me(Me.tableSteuerdaten.IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableSteuerdaten.IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Bezeichnung() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSteuerdaten.BezeichnungColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Bezeichnung in Tabelle Steuerdaten ist DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSteuerdaten.BezeichnungColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Feld1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSteuerdaten.Feld1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Feld1 in Tabelle Steuerdaten ist DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSteuerdaten.Feld1Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Feld2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSteuerdaten.Feld2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Feld2 in Tabelle Steuerdaten ist DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSteuerdaten.Feld2Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Feld3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSteuerdaten.Feld3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Feld3 in Tabelle Steuerdaten ist DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSteuerdaten.Feld3Column) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property Feld4() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSteuerdaten.Feld4Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte Feld4 in Tabelle Steuerdaten ist DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSteuerdaten.Feld4Column) = value
-            End Set
-        End Property
     End Class
     
     '''<summary>
@@ -531,21 +377,5 @@ Partial Public Class ToernverwaltungDataSet
             Me.eventRow = row
             Me.eventAction = action
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Row() As SteuerdatenRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 End Class

@@ -58,7 +58,11 @@ Public Class ImportTests
         Assert.Equal("ACI Split", toern.Rows(0)("Ausgangsmarina"))
         Assert.Equal(New Date(2025, 6, 7), toern.Rows(0)("DatumVon"))
         Assert.Equal(toern.Rows(0)("ID").ToString, toern.Rows(0)("IDToern"))
-        Assert.Equal("Bavaria", Abfrage(db, "select Marke from Boot where Bootname = 'Seestern'").Rows(0)(0))
+        Dim boot = Abfrage(db, "select * from Boot where Bootname = 'Seestern'").Rows(0)
+        Assert.Equal("Bavaria", boot("Marke"))
+        For Each spalte In {"VerbrauchLiterproSm", "Reinigung", "Bettzeug", "Aussenborder", "Gas", "Spinaker", "Permit", "Marinakosten", "SonstigeKosten", "Inverter", "WiFi"}
+            Assert.Equal("0", boot(spalte).ToString)
+        Next
         Assert.Equal("Adria Yachting", Abfrage(db, "select Agentur from Charter where Charterfirma = 'Sail Split'").Rows(0)(0))
         Assert.Equal("Frau Berger", Abfrage(db, "select Ansprechspartner from Agentur where Agentur = 'Adria Yachting'").Rows(0)(0))
         Assert.Equal(2, Abfrage(db, "select * from CrewAdressen where VZname in ('Hansi', 'Evi')").Rows.Count)

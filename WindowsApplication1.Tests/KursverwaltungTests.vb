@@ -27,6 +27,9 @@ Public Class KursverwaltungTests
         End Using
         Assert.Equal("Update ist fertig, die Datenbank Ausbildung.mdb ist auf dem neuesten Stand", kurs.Label23.Text)
         Assert.Equal("Kurse: 2/2 Sätze", kurs.Label12.Text)
+        Assert.Equal("VeranstalTeilnehmer: 1/1 Sätze", kurs.Label11.Text)
+        Assert.Equal("Standort: 2/2 Sätze", kurs.Label22.Text)
+        Assert.True(kurs.Label22.Visible)
         Assert.False(File.Exists(Path.Combine(ordner, "AusbildungNeu.mdb")))
         Assert.Equal(2L, Abfrage(sicherung, "select count(*) from Kurse").Rows(0)(0))
 

@@ -680,10 +680,9 @@ Public Class Kursverwaltung
 
                 'Aktualisiere  und schreibe
                 taStandortN.Update(dsAusbildungN.Standort)
-                ' Label11 is also used by VeranstalTeilnehmer, so this count replaces that one on
-                ' screen.
-                Label11.Text = "Standort: " + bsStandort.Count.ToString + "/" + (ij + 1).ToString + " Sätze"
-                Label11.Refresh()
+                Label22.Visible = True
+                Label22.Text = "Standort: " + bsStandort.Count.ToString + "/" + (ij + 1).ToString + " Sätze"
+                Label22.Refresh()
                 nAdapter.SelectCommand.CommandText = "Select * from Standort"
                 dsAusbildungN.Standort.Clear()
                 nAdapter.Fill(dsAusbildungN.Standort)

@@ -407,17 +407,17 @@ Partial Public Class Import
             dsToernverwaltung.Boot.Rows(0).Item("R3") = dsExport.BootE.Rows(ip).Item("R3").ToString
             dsToernverwaltung.Boot.Rows(0).Item("Motoryacht") = dsExport.BootE.Rows(ip).Item("Motoryacht").ToString
             dsToernverwaltung.Boot.Rows(0).Item("Segelyacht") = dsExport.BootE.Rows(ip).Item("Segelyacht").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("VerbrauchLiterproSm") = dsExport.BootE.Rows(ip).Item("VerbrauchLiterproSm").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Reinigung") = dsExport.BootE.Rows(ip).Item("Reinigung").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Bettzeug") = dsExport.BootE.Rows(ip).Item("Bettzeug").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Aussenborder") = dsExport.BootE.Rows(ip).Item("Aussenborder").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Gas") = dsExport.BootE.Rows(ip).Item("Gas").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Spinaker") = dsExport.BootE.Rows(ip).Item("Spinaker").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Permit") = dsExport.BootE.Rows(ip).Item("Permit").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Marinakosten") = dsExport.BootE.Rows(ip).Item("Marinakosten").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("SonstigeKosten") = dsExport.BootE.Rows(ip).Item("SonstigeKosten").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("Inverter") = dsExport.BootE.Rows(ip).Item("Inverter").ToString
-            dsToernverwaltung.Boot.Rows(0).Item("WiFi") = dsExport.BootE.Rows(ip).Item("WiFi").ToString
+            dsToernverwaltung.Boot.Rows(0).Item("VerbrauchLiterproSm") = IIf(dsExport.BootE.Rows(ip).Item("VerbrauchLiterproSm").ToString = "", 0, dsExport.BootE.Rows(ip).Item("VerbrauchLiterproSm").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Reinigung") = IIf(dsExport.BootE.Rows(ip).Item("Reinigung").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Reinigung").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Bettzeug") = IIf(dsExport.BootE.Rows(ip).Item("Bettzeug").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Bettzeug").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Aussenborder") = IIf(dsExport.BootE.Rows(ip).Item("Aussenborder").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Aussenborder").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Gas") = IIf(dsExport.BootE.Rows(ip).Item("Gas").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Gas").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Spinaker") = IIf(dsExport.BootE.Rows(ip).Item("Spinaker").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Spinaker").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Permit") = IIf(dsExport.BootE.Rows(ip).Item("Permit").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Permit").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Marinakosten") = IIf(dsExport.BootE.Rows(ip).Item("Marinakosten").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Marinakosten").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("SonstigeKosten") = IIf(dsExport.BootE.Rows(ip).Item("SonstigeKosten").ToString = "", 0, dsExport.BootE.Rows(ip).Item("SonstigeKosten").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("Inverter") = IIf(dsExport.BootE.Rows(ip).Item("Inverter").ToString = "", 0, dsExport.BootE.Rows(ip).Item("Inverter").ToString)
+            dsToernverwaltung.Boot.Rows(0).Item("WiFi") = IIf(dsExport.BootE.Rows(ip).Item("WiFi").ToString = "", 0, dsExport.BootE.Rows(ip).Item("WiFi").ToString)
             taBoot.Update(dsToernverwaltung.Boot)
             ' Charterimport looks up the company held in this field, so after this line it names
             ' the charter company of the imported boat.

@@ -828,11 +828,16 @@ Public Class Kursverwaltung
             'Zuerst Ausbildung kopieren
             fl = IsFileInUse("Ausbildung.mdb")
             ' CopyFile does not overwrite, so an existing AusbildungAlt.mdb raises an exception
-            ' here. Any other copy failure also lands in the Catch and asks the same question.
+            ' here. Any other copy failure ends the update without asking.
             Try
                 My.Computer.FileSystem.CopyFile("Ausbildung.mdb", _
                                                 My.Application.Info.DirectoryPath & "\updateTD\AusbildungAlt.mdb")
             Catch
+                If Not My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\updateTD\AusbildungAlt.mdb") Then
+                    MsgBox("Update von Ausbildung.mdb wurde nicht durchgeführt")
+                    Me.Close()
+                    Exit Sub
+                End If
                 Dim antwort As Single = MsgBox("Alte AusbildungAlt.mdb ist vorhanden. Überschreiben?", vbOKCancel)
                 If antwort = vbOK Then
                     ' The delete and the retry copy are not inside a Try, so a failure here ends
@@ -889,12 +894,11 @@ Public Class Kursverwaltung
             Catch
                 IsFileInUse = True
             Finally
-                IsFileInUse = True
                 FileClose(intH)
             End Try
             FileClose(intH)
         End If
-        Return True
+        Return IsFileInUse
     End Function
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click

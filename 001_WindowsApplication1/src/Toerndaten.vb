@@ -386,9 +386,9 @@ Public Class Toerndaten
         Dim rowView As DataRowView = CType(bsBordkassaN.Current, DataRowView)
 
         LAdapter.SelectCommand = New OleDbCommand
-        ' The whole copy is inside the Try because the old database may not contain Bordkassa. Any
-        ' exception in the block ends at the 0-rows message, including one raised after some rows
-        ' were already saved.
+        ' The whole copy is inside the Try because the old database may not contain Bordkassa. An
+        ' exception while no source rows are loaded ends at the 0-rows message; one raised after
+        ' source rows were loaded is passed on.
         Try
 
 
@@ -447,6 +447,7 @@ Public Class Toerndaten
             End If
 
         Catch ex As Exception
+            If dsToernverwaltung.Bordkassa.Rows.Count > 0 Then Throw
             Label4.Text = "Bordkassa: ist neu 0 Sätze"
             Label4.Refresh()
         End Try
@@ -1179,8 +1180,8 @@ Public Class Toerndaten
 
         LAdapter.SelectCommand = New OleDbCommand
 
-        ' Same reason as in Bordkassa: the old database may lack Wacheplan. Every exception in the
-        ' block, even one during the loop, shows the 0-rows message.
+        ' Same reason as in Bordkassa: the old database may lack Wacheplan. An exception while no
+        ' source rows are loaded shows the 0-rows message; otherwise it is passed on.
         Try
             LAdapter.SelectCommand.Connection = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data " & _
                                 "Source=toernverwaltung.mdb")
@@ -1233,6 +1234,7 @@ Public Class Toerndaten
             End If
 
         Catch ex As Exception
+            If dsToernverwaltung.Wacheplan.Rows.Count > 0 Then Throw
             Label3.Text = "Wacheplan: ist neu 0 Sätze"
             Label3.Refresh()
         End Try
@@ -1498,12 +1500,11 @@ Public Class Toerndaten
             Catch
                 IsFileInUse = True
             Finally
-                IsFileInUse = True
                 FileClose(intNextFreeFile)
             End Try
             FileClose(intNextFreeFile)
         End If
-        Return True
+        Return IsFileInUse
 
     End Function
 

@@ -89,6 +89,19 @@ Public Class ImportTests
     End Sub
 
     <Fact>
+    Public Sub Import_eines_Toerns_ohne_bekanntes_Boot_uebernimmt_die_Crew()
+        Dim ordner = Vorbereiten(Nothing)
+        Abfrage(Path.Combine(ordner, "Export.mdb"), "delete from BootE")
+        Dim import = Formular()
+        import.Importieren.PerformClick()
+
+        Dim db = Path.Combine(ordner, "Toernverwaltung.mdb")
+        Assert.Empty(Abfrage(db, "select * from Boot").Rows)
+        Assert.Equal(2, Abfrage(db, "select * from TC where Toern = 'Kornati 2025'").Rows.Count)
+        Aufraeumen(import)
+    End Sub
+
+    <Fact>
     Public Sub Import_eines_vorhandenen_Toerns_fragt_jede_Abweichung_und_ersetzt_keine_Datei()
         Dim ordner = Vorbereiten("VorhandenerToern")
         File.WriteAllText(Path.Combine(ordner, "ziel", "karte", "Kornati2025.jpg"), "eigene Karte")

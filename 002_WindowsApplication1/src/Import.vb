@@ -331,8 +331,10 @@ Partial Public Class Import
                 Bootupdate()
 
         End Select
-        ' BootDir reads the first Boot row, so the table must hold a row at this point.
-        BootDir(boot, dsToernverwaltung.Boot.Rows(0).Item("Marina").ToString)
+        ' BootDir reads the first Boot row, so it runs only when the table holds a row.
+        If dsToernverwaltung.Boot.Rows.Count > 0 Then
+            BootDir(boot, dsToernverwaltung.Boot.Rows(0).Item("Marina").ToString)
+        End If
 
         boot1 = " "
     End Sub

@@ -3,7 +3,7 @@
 # (hier SQLite-Dateien, siehe stubs/OleDb.vb) entstehen dort aus den Schemas in Datenbank/.
 set -e
 here=$(cd "$(dirname "$0")/.." && pwd)
-src="$here/001_WindowsApplication1/src"
+src="$here/WindowsApplication1"
 dotnet build -v q -nologo "$src/WindowsApplication1.vbproj" >/dev/null
 bin="$src/bin/Debug/net48"
 for db in Toernverwaltung:Toernverwaltung ToernverwaltungNeu:Toernverwaltung Ausbildung:Ausbildung AusbildungNeu:Ausbildung Export:Export; do

@@ -1,8 +1,5 @@
 Public Class Begruessung
-    ''' <summary>
-    ''' These strings are converted to Date using the current culture's format.
-    ''' </summary>
-    Public anfang As Date = "01.01.1920"
-    Public ende As Date = "31.12.2050"
+    Public anfang As Date = #1/1/1920#
+    Public ende As Date = #12/31/2050#
 
 End Class
